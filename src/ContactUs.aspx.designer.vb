@@ -29,7 +29,7 @@ Partial Public Class ContactUs
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents txtEmail As Global.System.Web.UI.HtmlControls.HtmlInputGenericControl
+    Protected WithEvents txtEmail As Global.System.Web.UI.HtmlControls.HtmlInputText
 
     '''<summary>
     '''txtContactNumber control.
@@ -38,7 +38,7 @@ Partial Public Class ContactUs
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents txtContactNumber As Global.System.Web.UI.HtmlControls.HtmlInputGenericControl
+    Protected WithEvents txtContactNumber As Global.System.Web.UI.HtmlControls.HtmlInputText
 
     '''<summary>
     '''txtMessage control.

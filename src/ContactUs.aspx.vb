@@ -31,7 +31,12 @@ Public Class ContactUs
         ' With no arguments, host, port and credentials come from the application's mail settings
         ' configuration.
         client = New Net.Mail.SmtpClient
-        client.Send(noreply)
+        Try
+            client.Send(noreply)
+        Finally
+            client.Dispose()
+            noreply.Dispose()
+        End Try
         Response.Redirect("ThankYou.aspx")
     End Sub
 

@@ -18,11 +18,11 @@ Public Class ContactUs
         message = "<table style='font-family: Century Gothic; font-size: 12pt' cellpadding='0' cellspacing='5' border='0'>"
         ' Each visitor value is HTML-encoded because the body is sent as HTML, so typed markup
         ' shows as text.
-        message += "<tr><td style='color: #000000'><b>&nbsp; Name: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtName.Value) & Chr(12) & "</td></tr>"
-        message += "<tr><td style='color: #000000'><b>&nbsp; Contact Number: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtContactNumber.Value) & Chr(12) & "</td></tr>"
-        message += "<tr><td style='color: #000000'><b>&nbsp; Email Address: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtEmail.Value) & Chr(12) & "</td></tr>"
-        message += "<tr><td style='color: #000000'><b>&nbsp; Message: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtMessage.Value) & Chr(12) & "</td></tr>"
-        message += Chr(12)
+        message += "<tr><td style='color: #000000'><b>&nbsp; Name: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtName.Value) & vbFormFeed & "</td></tr>"
+        message += "<tr><td style='color: #000000'><b>&nbsp; Contact Number: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtContactNumber.Value) & vbFormFeed & "</td></tr>"
+        message += "<tr><td style='color: #000000'><b>&nbsp; Email Address: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtEmail.Value) & vbFormFeed & "</td></tr>"
+        message += "<tr><td style='color: #000000'><b>&nbsp; Message: </b></td><td style='color: #bf9436'>" & Server.HtmlEncode(txtMessage.Value) & vbFormFeed & "</td></tr>"
+        message += vbFormFeed
 
         message += "</table>"
         noreply.Body = message
